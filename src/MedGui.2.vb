@@ -45,7 +45,7 @@ Partial Public Class MedGui
         End If
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TextBox12.Text = FolderBrowserDialog1.SelectedPath
         End If
@@ -54,12 +54,12 @@ Partial Public Class MedGui
     End Sub
 
     Sub path()
-        p1 = " -path_snap " & Chr(34) & TextBox12.Text & Chr(34)
-        p2 = " -path_sav " & Chr(34) & TextBox13.Text & Chr(34)
-        p3 = " -path_state " & Chr(34) & TextBox11.Text & Chr(34)
-        p4 = " -path_movie " & Chr(34) & TextBox14.Text & Chr(34)
-        p5 = " -path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
-        p6 = " -path_palette " & Chr(34) & TextBox16.Text & Chr(34)
+        p1 = " -filesys.path_snap " & Chr(34) & TextBox12.Text & Chr(34)
+        p2 = " -filesys.path_sav " & Chr(34) & TextBox13.Text & Chr(34)
+        p3 = " -filesys.path_state " & Chr(34) & TextBox11.Text & Chr(34)
+        p4 = " -filesys.path_movie " & Chr(34) & TextBox14.Text & Chr(34)
+        p5 = " -filesys.path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
+        p6 = " -filesys.path_palette " & Chr(34) & TextBox16.Text & Chr(34)
     End Sub
 
     Sub chiudi_intro()
@@ -168,6 +168,8 @@ Partial Public Class MedGui
                 MedGuiSimple.PictureBox1.Image = PictureBox2.Image
 
             ElseIf mednew = MsgBoxResult.Ok Then
+                ver_internet()
+                If vint <> "OK" Then MsgBox("You must connect to the internet to download Mednafen.", MsgBoxStyle.Exclamation, "Online service missing") : Exit Sub
                 My.Computer.Network.DownloadFile("http://downloads.example/MedGui/mednafen.zip", cartella & "\temp\mednafen.zip", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                 ZipFilePath = cartella & "\temp\mednafen.zip"
                 PathZipEx = cartella
@@ -339,7 +341,7 @@ Partial Public Class MedGui
 
         ver_internet()
         If vint = "OK" Then
-            Process.Start(toolink)
+            Process.Start("xdg-open", toolink)
         Else
             MsgBox("You must connect to internet", vbExclamation, "Online service missing")
         End If
@@ -458,7 +460,9 @@ Partial Public Class MedGui
             If c_a = True Then
 
             Else
-
+                ' Controls bind to My.Settings only once created: the window shows while each tab is
+                ' selected, and Timer4 hides it again.
+                Me.Show()
                 TabControl1.SelectedTab = TabPage1
                 TabControl1.SelectedTab = TabPage2
                 TabControl1.SelectedTab = TabPage3
@@ -467,7 +471,7 @@ Partial Public Class MedGui
                 TabControl1.SelectedTab = TabPage6
                 TabControl1.SelectedTab = TabPage7
                 TabControl1.SelectedTab = TabPage3
-
+                Timer4.Start()
             End If
             TabControl1.SelectedTab = TabPage3
 

@@ -13,7 +13,7 @@ Public Class MedGuiSimple
                 TextBox1.Text = "Select a rom or cue game"
                 PictureBox1.Image = My.Resources.buggy
             Else
-                MedGui.icone_console()
+                MedGui.ico_console()
             End If
         End If
 
@@ -50,7 +50,7 @@ Public Class MedGuiSimple
     End Sub
     Private Sub MedGuiSimple_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Read_Last_Rom_Used()
-        MedGui.icone_console()
+        MedGui.ico_console()
         sw = False
         dpi_corr()
         Me.Width = 317
@@ -249,13 +249,13 @@ Public Class MedGuiSimple
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ' Moving forward is allowed up to index 12, so the highest index reachable here is 13.
-        If MedGui.SY.SelectedIndex > 12 Then : Exit Sub
+        ' Moving forward is allowed up to index 13, so the last console (index 14) is reachable.
+        If MedGui.SY.SelectedIndex > 13 Then : Exit Sub
         Else : MedGui.SY.SelectedIndex += 1
         End If
     End Sub
 
-    Private Sub Button1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button1.DragDrop
+    Friend Sub Button1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button1.DragDrop
         RomSelector.Close()
         pulisci_rom()
         MedGui.PCD.Checked = False
@@ -288,7 +288,7 @@ Public Class MedGuiSimple
 
     End Sub
 
-    Private Sub Button1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button1.DragEnter
+    Friend Sub Button1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button1.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.All
         End If

@@ -1,0 +1,2 @@
+Public Class ErLog
+End Class

@@ -1,0 +1,2 @@
+Public Class GuiOpt
+End Class

@@ -1,0 +1,127 @@
+' Downloads from the program's site and its update check, through the stand-in server downloads-server.exe.
+Public Class ScaricaTests
+    <Fact>
+    Public Sub A_missing_mednafen_is_downloaded_at_start_and_then_launches()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(True)
+                                 Dim exe = p.Cartella & "/mednafen.exe"
+                                 IO.File.Move(exe, exe & ".orig")
+                                 Try
+                                     p.Rispondi("Error Load message", "Yes")
+                                     p.Rispondi("Generic message", "OK")
+                                     p.Avvia()
+                                     Assert.True(IO.File.Exists(exe), String.Join("|", p.Visti))
+                                     p.Adv.TextBox1.Text = p.ScriviRom("downloaded.nes")
+                                     p.Adv.lancia_rom()
+                                     Assert.True(Programma.Attendi(Function() Programma.Mednafen().Count > 0, 10), "mednafen did not start")
+                                 Finally
+                                     IO.File.Delete(exe)
+                                     IO.File.Move(exe & ".orig", exe)
+                                     IO.File.Delete(p.Cartella & "/scaricato.txt")
+                                 End Try
+                             End Using
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_refused_launch_answered_OK_downloads_and_extracts_mednafen()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(True)
+                                 Try
+                                     p.Avvia()
+                                     p.Adv.TextBox1.Text = p.ScriviRom("refused.nes")
+                                     p.Adv.Custom.Text = "-no.such.setting 1"
+                                     p.Rispondi("Generic Error", "OK")
+                                     p.Rispondi("Generic message", "OK")
+                                     p.Adv.lancia_rom()
+                                     Assert.True(Programma.Attendi(Function() p.Risposte.Count = 0, 15), String.Join("|", p.Visti))
+                                     Assert.True(IO.File.Exists(p.Cartella & "/scaricato.txt"))
+                                 Finally
+                                     IO.File.Delete(p.Cartella & "/scaricato.txt")
+                                 End Try
+                             End Using
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Search_update_says_up_to_date()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(True)
+                                 IO.File.WriteAllText(s.Cartella & "/version.txt", "v1.99996")
+                                 p.Avvia()
+                                 p.Adv.Show()
+                                 p.Rispondi("Generic message", "OK")
+                                 p.Adv.Button33.PerformClick()
+                                 Assert.StartsWith("Generic message:", p.Visti.Single())
+                             End Using
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Search_update_offers_a_newer_version_and_opens_it_in_the_browser()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(True)
+                                 IO.File.WriteAllText(s.Cartella & "/version.txt", "v1.99997")
+                                 Dim aperti = Programma.Browser()
+                                 p.Avvia()
+                                 p.Adv.Show()
+                                 p.Rispondi("MedGui update", "Yes")
+                                 p.Adv.Button33.PerformClick()
+                                 Assert.True(Programma.Attendi(Function() IO.File.ReadAllText(aperti) <> "", 5), String.Join("|", p.Visti))
+                                 Assert.Equal("http://downloads.example/MedGui/MedGui.zip", IO.File.ReadAllText(aperti).Trim())
+                             End Using
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Without_the_site_search_update_asks_for_an_internet_connection()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(False)
+                                 p.Avvia()
+                                 p.Adv.Show()
+                                 p.Rispondi("Online service missing", "OK")
+                                 p.Adv.Button33.PerformClick()
+                                 Assert.StartsWith("Online service missing:", p.Visti.Single())
+                             End Using
+                         End Sub)
+    End Sub
+End Class
+
+' The site as a fresh program finds it: its requests go to a free local port, where the stand-in server
+' serves a folder holding mednafen.zip (the launcher, with its mode, and scaricato.txt) if avvia.
+Public Class Sito
+    Implements IDisposable
+
+    Public ReadOnly Cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "medgui-site")
+    Private ReadOnly Proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+    Private ReadOnly Server As Process
+
+    Public Sub New(ByVal avvia As Boolean)
+        Dim libera As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libera.Start()
+        Dim porta = CType(libera.LocalEndpoint, Net.IPEndPoint).Port
+        libera.Stop()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", porta)
+        Global.MedGui.Module1.vint = Nothing
+        If Not avvia Then Return
+        Dim bin = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
+        IO.Directory.CreateDirectory(Cartella)
+        Using zip As New IO.Compression.ZipArchive(IO.File.Create(Cartella & "/mednafen.zip"), IO.Compression.ZipArchiveMode.Create)
+            Dim voce = zip.CreateEntry("mednafen.exe")
+            voce.ExternalAttributes = &O100755 << 16
+            Using f = voce.Open()
+                Dim dati = IO.File.ReadAllBytes(bin & "mednafen.exe")
+                f.Write(dati, 0, dati.Length)
+            End Using
+            zip.CreateEntry("scaricato.txt")
+        End Using
+        Server = Process.Start(New ProcessStartInfo("mono", """" & bin & "downloads-server.exe"" " & porta & " """ & Cartella & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Server.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Net.WebRequest.DefaultWebProxy = Proxy
+        If Server IsNot Nothing Then Server.Kill()
+        If IO.Directory.Exists(Cartella) Then IO.Directory.Delete(Cartella, True)
+    End Sub
+End Class
