@@ -4,11 +4,10 @@ Namespace SevenZip
     Public Class SevenZipExtractor
         Implements IDisposable
 
-        Private Shared libreria As String
         Private ReadOnly archivio As String
 
+        ' The stand-in loads no native library: the path is not needed.
         Public Shared Sub SetLibraryPath(ByVal libraryPath As String)
-            libreria = libraryPath
         End Sub
 
         Public Sub New(ByVal archiveFullName As String)

@@ -1,14 +1,9 @@
 ' Issue 3: the buttons and option controls of the advanced window.
 Public Class AvanzataTests
-    Private Shared Sub Avanzata(ByVal p As Programma)
-        p.Avvia()
-        p.Simple.Button4.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Rom_launch_and_the_window_buttons_do_their_jobs()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              Dim rom = p.ScriviRom("adv.nes")
                              p.Rispondi("Open", "Open", rom)
                              p.Adv.Button1.PerformClick()
@@ -33,7 +28,7 @@ Public Class AvanzataTests
     <Fact>
     Public Sub A_file_dropped_on_the_rom_box_loads()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              Dim rom = p.ScriviZeri("dropped.pce", 8192)
                              Dim dati As New DataObject(DataFormats.FileDrop, {rom})
                              GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.Adv.TextBox1, {New DragEventArgs(dati, 0, 0, 0, DragDropEffects.All, DragDropEffects.All)})
@@ -44,7 +39,7 @@ Public Class AvanzataTests
     <Fact>
     Public Sub A_chosen_folder_goes_to_its_box_and_to_mednafen_and_clear_empties_them()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              Dim cartella = IO.Path.Combine(IO.Path.GetTempPath(), "medgui-tests", "states")
                              IO.Directory.CreateDirectory(cartella)
                              p.Adv.FolderBrowserDialog1.SelectedPath = cartella
@@ -62,7 +57,7 @@ Public Class AvanzataTests
     <Fact>
     Public Sub The_rom_dialog_opens_in_the_systems_rom_folder()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              Dim cartella = IO.Path.GetDirectoryName(p.ScriviRom("folder.nes"))
                              p.Adv.SY.Text = "nes"
                              p.Adv.TabControl1.SelectedTab = p.Adv.TabPage4
@@ -80,7 +75,7 @@ Public Class AvanzataTests
     <Fact>
     Public Sub The_option_controls_update_what_they_name()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              p.Adv.TrackBar5.Value = 120
                              GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.Adv.TrackBar5, {EventArgs.Empty})
                              Assert.Equal("120", p.Adv.VOL.Text)
@@ -116,7 +111,7 @@ Public Class AvanzataTests
     <Fact>
     Public Sub Closing_the_advanced_window_ends_the_program()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata()
                              Dim semplice = p.Simple
                              p.Adv.Close()
                              Assert.True(semplice.IsDisposed)

@@ -1,20 +1,9 @@
 Public Class ReteTests
-    ' A user's click on a control without PerformClick (a CheckBox), or a double-click.
-    Shared Sub Clicca(ByVal c As Control, Optional ByVal evento As String = "OnClick")
-        GetType(Control).GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Shared Sub Avanzata(ByVal p As Programma)
-        p.Avvia()
-        p.Simple.Button4.PerformClick()
-        p.Adv.TabControl1.SelectedTab = p.Adv.TabPage6
-    End Sub
-
     <Fact>
     Public Sub A_launch_with_movie_and_sound_set_records_both_named_after_the_rom()
         Dim rom As String = Nothing
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata(p.Adv.TabPage6)
                              rom = p.ScriviRom("recorded.nes")
                              IO.File.Delete(IO.Path.ChangeExtension(rom, ".wav"))
                              IO.File.Delete(IO.Path.ChangeExtension(rom, ".mov"))
@@ -23,7 +12,7 @@ Public Class ReteTests
                              p.Adv.MOV.Checked = True
                              p.Adv.SND.Checked = True
                              p.Adv.Custom.Text = "-sound.driver sdl" ' ALSA has no device here; SDL_AUDIODRIVER=dummy gives SDL one
-                             Clicca(p.Adv.FNSAR)
+                             Programma.Clicca(p.Adv.FNSAR)
                              p.Adv.Button17.PerformClick()
                              Assert.True(Programma.Attendi(Function() Programma.Mednafen().Count > 0, 10), "mednafen did not start")
                              Programma.Attendi(Function() False, 2)
@@ -39,11 +28,8 @@ Public Class ReteTests
                              Dim registro = IO.Path.Combine(p.Cartella, "mednafen-server.log")
                              IO.File.Delete(conf)
                              IO.File.Delete(registro)
-                             Dim libera As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-                             libera.Start()
-                             Dim porta = CType(libera.LocalEndpoint, Net.IPEndPoint).Port.ToString()
-                             libera.Stop()
-                             Avanzata(p)
+                             Dim porta = Programma.PortaLibera().ToString()
+                             p.Avanzata(p.Adv.TabPage6)
                              Assert.False(p.Adv.Button42.Enabled)
                              p.Adv.S_POR.Text = porta
                              p.Adv.Button40.PerformClick()
@@ -72,7 +58,7 @@ Public Class ReteTests
                              IO.Directory.CreateDirectory(cartella)
                              IO.File.WriteAllBytes(mp3 & ".pcm", Enumerable.Range(0, 44100).SelectMany(Function(i) BitConverter.GetBytes(CShort(Math.Sin(2 * Math.PI * 440 * i / 44100) * 16000))).ToArray())
                              Process.Start(New ProcessStartInfo("lame", "-r -s 44.1 -m m --silent " & mp3 & ".pcm " & mp3) With {.UseShellExecute = False}).WaitForExit()
-                             Avanzata(p)
+                             p.Avanzata(p.Adv.TabPage6)
                              p.Adv.ListAddsFile.Items.Add(mp3)
                              p.Adv.DelS.Checked = True
                              p.Adv.Convert.PerformClick()
@@ -90,10 +76,10 @@ Public Class ReteTests
     <Fact>
     Public Sub A_double_click_removes_the_chosen_audio_file_and_Clear_the_rest()
         Programma.Esegui(Sub(p)
-                             Avanzata(p)
+                             p.Avanzata(p.Adv.TabPage6)
                              p.Adv.ListAddsFile.Items.AddRange({"a.mp3", "b.mp3", "c.mp3"})
                              p.Adv.ListAddsFile.SelectedIndex = 1
-                             Clicca(p.Adv.ListAddsFile, "OnDoubleClick")
+                             Programma.Clicca(p.Adv.ListAddsFile, "OnDoubleClick")
                              Assert.Equal({"a.mp3", "c.mp3"}, p.Adv.ListAddsFile.Items.Cast(Of String))
                              p.Adv.Button49.PerformClick()
                              Assert.Empty(p.Adv.ListAddsFile.Items)

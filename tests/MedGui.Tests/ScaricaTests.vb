@@ -97,10 +97,7 @@ Public Class Sito
     Private ReadOnly Server As Process
 
     Public Sub New(ByVal avvia As Boolean)
-        Dim libera As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        libera.Start()
-        Dim porta = CType(libera.LocalEndpoint, Net.IPEndPoint).Port
-        libera.Stop()
+        Dim porta = Programma.PortaLibera()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", porta)
         Global.MedGui.Module1.vint = Nothing
         If Not avvia Then Return

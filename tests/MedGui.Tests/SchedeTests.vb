@@ -1,15 +1,9 @@
 ' Issue 4: the per-system tabs pass their options to the real mednafen.
 Public Class SchedeTests
-    Private Shared Sub Scheda(ByVal p As Programma, ByVal scheda As TabPage)
-        p.Avvia()
-        p.Simple.Button4.PerformClick()
-        p.Adv.TabControl1.SelectedTab = scheda
-    End Sub
-
     <Fact>
     Public Sub The_pc_engine_tab_options_reach_pce_and_pce_fast()
         Programma.Esegui(Sub(p)
-                             Scheda(p, p.Adv.TabPage1)
+                             p.Avanzata(p.Adv.TabPage1)
                              p.Adv.SY.Text = "pce"
                              For Each c In {p.Adv.PC_DSL, p.Adv.FSG, p.Adv.EAC, p.Adv.CheckBox2}
                                  Programma.Clicca(c)
@@ -30,7 +24,7 @@ Public Class SchedeTests
     <Fact>
     Public Sub A_bios_chosen_with_its_button_reaches_mednafens_settings()
         Programma.Esegui(Sub(p)
-                             Scheda(p, p.Adv.TabPage1)
+                             p.Avanzata(p.Adv.TabPage1)
                              Dim bios = p.ScriviZeri("syscard.pce", 16)
                              p.Rispondi("Open", "Open", bios)
                              p.Adv.Button4.PerformClick()
@@ -43,7 +37,7 @@ Public Class SchedeTests
     <Fact>
     Public Sub The_virtual_boy_nes_wonderswan_and_neo_geo_options_reach_mednafen()
         Programma.Esegui(Sub(p)
-                             Scheda(p, p.Adv.TabPage2)
+                             p.Avanzata(p.Adv.TabPage2)
                              p.Adv.SY.Text = "nes"
                              For Each c In {p.Adv.NAR, p.Adv.N106, p.Adv.N_DSL, p.Adv.C_PAL}
                                  Programma.Clicca(c)
@@ -83,7 +77,7 @@ Public Class SchedeTests
     <Fact>
     Public Sub The_snes_mega_drive_and_playstation_options_reach_mednafen()
         Programma.Esegui(Sub(p)
-                             Scheda(p, p.Adv.TabPage7)
+                             p.Avanzata(p.Adv.TabPage7)
                              p.Adv.SY.Text = "snes"
                              Programma.Clicca(p.Adv.SAR)
                              Programma.Clicca(p.Adv.EMTSN1)
