@@ -54,12 +54,12 @@ Partial Public Class MedGui
     End Sub
 
     Sub path()
-        p1 = " -filesys.path_snap " & Chr(34) & TextBox12.Text & Chr(34)
-        p2 = " -filesys.path_sav " & Chr(34) & TextBox13.Text & Chr(34)
-        p3 = " -filesys.path_state " & Chr(34) & TextBox11.Text & Chr(34)
-        p4 = " -filesys.path_movie " & Chr(34) & TextBox14.Text & Chr(34)
-        p5 = " -filesys.path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
-        p6 = " -filesys.path_palette " & Chr(34) & TextBox16.Text & Chr(34)
+        p1 = " -path_snap " & Chr(34) & TextBox12.Text & Chr(34)
+        p2 = " -path_sav " & Chr(34) & TextBox13.Text & Chr(34)
+        p3 = " -path_state " & Chr(34) & TextBox11.Text & Chr(34)
+        p4 = " -path_movie " & Chr(34) & TextBox14.Text & Chr(34)
+        p5 = " -path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
+        p6 = " -path_palette " & Chr(34) & TextBox16.Text & Chr(34)
     End Sub
 
     Sub chiudi_intro()
@@ -140,8 +140,9 @@ Partial Public Class MedGui
             mednew = MsgBox("This MedGui version is compatible only with Mednafen 0.9.XX or upper series." & vbNewLine & vbNewLine & "You have selected a incompatible rom or you have set a wrong option in the gui, press ABORT to see the log output or press OK to download last Mednafen version.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "Generic Error")
             If mednew = MsgBoxResult.Cancel Then
                 If GuiOpt.STLog.Checked = True Then
-                    stdout = Chr(34) & cartella & "\stdout.txt" & Chr(34)
-                    Process.Start(stdout.Trim)
+                    ' Under Mono, Process.Start of a document fails (no shell execute): xdg-open opens it.
+                    stdout = Chr(34) & IO.Path.Combine(cartella, "stdout.txt") & Chr(34)
+                    Process.Start("xdg-open", stdout.Trim)
                 ElseIf GuiOpt.STLog.Checked = False Then
                     Try
                         Dim reader As System.IO.StreamReader = Nothing
@@ -341,7 +342,7 @@ Partial Public Class MedGui
 
         ver_internet()
         If vint = "OK" Then
-            Process.Start("xdg-open", toolink)
+            Process.Start("xdg-open", Chr(34) & toolink & Chr(34))
         Else
             MsgBox("You must connect to internet", vbExclamation, "Online service missing")
         End If

@@ -14,7 +14,7 @@ Partial Public Class MedGui
             est_rom = LCase(IO.Path.GetExtension(TextBox1.Text))
         End If
 
-        If est_rom = ".7z" Or est_rom = ".rar" Then
+        If est_rom = ".7z" Or est_rom = ".rar" Or est_rom = ".zip" Then
             pulisci_rom()
             ZipFilePath = TextBox1.Text
             PathZipEx = cartella & "\rom_temp"
@@ -124,7 +124,7 @@ Partial Public Class MedGui
             Case "wswan"
                 opzioni &= " -wswan.name " & Chr(34) & TextBox8.Text & Chr(34) & " -wswan.byear " & ComboBox5.Text &
                     " -wswan.bmonth " & ComboBox4.Text & " -wswan.bday " & ComboBox3.Text & " -wswan.blood " & ComboBox21.Text &
-                    " -wswan.sex " & IIf(WSF.Checked, "female", "male") & " -wswan.rotateinput " & attivo(REDw)
+                    " -wswan.sex " & IIf(WSF.Checked, "female", "male") & " -wswan.input.builtin " & IIf(REDw.Checked, "gamepadraa", "gamepad")
             Case "lynx"
                 opzioni &= " -lynx.lowpass " & attivo(LLP) & " -lynx.rotateinput " & attivo(RED)
             Case "ngp"
@@ -164,7 +164,7 @@ Partial Public Class MedGui
     Sub avvia_help()
         Dim pagina As String = IO.Path.Combine(cartella, "Documentation", SY.Text & ".html")
         If Not IO.File.Exists(pagina) Then pagina = "/usr/share/doc/mednafen/" & SY.Text & ".html"
-        Process.Start("xdg-open", pagina)
+        Process.Start("xdg-open", Chr(34) & pagina & Chr(34))
     End Sub
 
     Sub avvia_about()
@@ -313,6 +313,13 @@ Partial Public Class MedGui
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Label66.BackColor = Color.FromArgb(255, 186, 0)
         Label80.BackColor = Color.FromArgb(0, 186, 255)
+    End Sub
+
+    ' Under Mono a box on the Filter tab does not follow its twin beneath it, bound to the same setting, and
+    ' launch reads the twin: each copies the other.
+    Private Sub Gemelli_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, SHA.TextChanged, ComboBox2.TextChanged, FIL.TextChanged, ComboBox10.TextChanged, YAF.TextChanged, ComboBox11.TextChanged, XAF.TextChanged, ComboBox12.TextChanged, YA.TextChanged, ComboBox13.TextChanged, XA.TextChanged
+        Dim gemelli As New Dictionary(Of Object, ComboBox) From {{ComboBox1, SHA}, {SHA, ComboBox1}, {ComboBox2, FIL}, {FIL, ComboBox2}, {ComboBox10, YAF}, {YAF, ComboBox10}, {ComboBox11, XAF}, {XAF, ComboBox11}, {ComboBox12, YA}, {YA, ComboBox12}, {ComboBox13, XA}, {XA, ComboBox13}}
+        gemelli(sender).Text = sender.Text
     End Sub
 
     Private Sub V_PRES_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles V_PRES.Click

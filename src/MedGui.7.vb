@@ -49,7 +49,7 @@ Partial Public Class MedGui
     End Sub
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-        Process.Start("xdg-open", IO.Path.Combine(cartella, "standard.conf"))
+        Process.Start("xdg-open", Chr(34) & IO.Path.Combine(cartella, "standard.conf") & Chr(34))
     End Sub
 
     Private Sub AddAudioFilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAudioFilesToolStripMenuItem.Click, Button44.Click
@@ -67,7 +67,7 @@ Partial Public Class MedGui
     End Sub
 
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
-        If cartella_audio <> "" Then Process.Start("xdg-open", cartella_audio)
+        If cartella_audio <> "" Then Process.Start("xdg-open", Chr(34) & cartella_audio & Chr(34))
     End Sub
 
     Private Sub Convert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Convert.Click

@@ -53,7 +53,7 @@ Public Class MedGuiSimple
         MedGui.ico_console()
         sw = False
         dpi_corr()
-        Me.Width = 317
+        Me.Width = scala(317)
         set_dip()
         Me.Text = ("MedGui Simple " + MedGui.Versione.Text)
         ' opzioni runs after avvio, so the chosen preset's values are written last.
@@ -132,22 +132,22 @@ Public Class MedGuiSimple
                 If GuiOpt.DSS.Checked = False Then
 
 
-                    For i As Integer = 317 To 469
+                    For i As Integer = scala(317) To scala(469)
                         Me.Width += 1
                     Next
                 Else
-                    Me.Width = 469
+                    Me.Width = scala(469)
                 End If
 
                 Button3.Text = "<"
 
             ElseIf Button3.Text = "<" Then
                 If GuiOpt.DSS.Checked = False Then
-                    For i As Integer = 317 To 469
+                    For i As Integer = scala(317) To scala(469)
                         Me.Width -= 1
                     Next
                 Else
-                    Me.Width = 317
+                    Me.Width = scala(317)
                 End If
 
                 Button3.Text = ">"
@@ -219,6 +219,12 @@ Public Class MedGuiSimple
     Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSC.Click
         PSC.Checked = True
     End Sub
+    ' Under Mono the form scales its controls for its font (designed at 6x13, AutoScaleDimensions), so
+    ' the fixed widths of this window follow the same scale.
+    Function scala(ByVal larghezza As Integer) As Integer
+        Return larghezza * CurrentAutoScaleDimensions.Width \ 6
+    End Function
+
     Sub dpi_corr()
         Dim g As System.Drawing.Graphics
         g = Me.CreateGraphics()

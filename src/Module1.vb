@@ -91,7 +91,7 @@ Module Module1
     End Sub
 
     Sub set_dip()
-        If ppix = 120 Then MedGuiSimple.Width = 469
+        If ppix = 120 Then MedGuiSimple.Width = MedGuiSimple.scala(469)
     End Sub
 
     Sub stato_ceck_simple()

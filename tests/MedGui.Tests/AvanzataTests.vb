@@ -46,11 +46,11 @@ Public Class AvanzataTests
                              p.Rispondi("Browse", "OK")
                              p.Adv.Button9.PerformClick()
                              Assert.Equal(cartella, p.Adv.TextBox11.Text)
-                             Assert.Contains("-filesys.path_state " & cartella, p.Lancia(p.ScriviRom("paths.nes")))
+                             Assert.Contains("-path_state " & cartella, p.Lancia(p.ScriviRom("paths.nes")))
                              Assert.Contains("filesys.path_state " & cartella, IO.File.ReadAllLines(IO.Path.Combine(p.Cartella, "mednafen.cfg")))
                              p.Adv.Button19.PerformClick()
                              Assert.Equal("", p.Adv.TextBox11.Text)
-                             Assert.Equal(" -filesys.path_state """"", Global.MedGui.Module1.p3)
+                             Assert.Equal(" -path_state """"", Global.MedGui.Module1.p3)
                          End Sub)
     End Sub
 

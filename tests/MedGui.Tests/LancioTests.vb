@@ -7,6 +7,14 @@ Public Class LancioTests
                              Assert.Empty(p.Visti)
                              Assert.Equal("Select a rom or cue game", p.Simple.TextBox1.Text)
                              Assert.Equal(Programma.Impronta(Global.MedGui.My.Resources.NES), Programma.Impronta(p.Simple.PictureBox1.Image))
+                             Assert.True(p.Simple.ClientRectangle.Contains(p.Simple.Button3.Bounds) And Not p.Simple.ClientRectangle.Contains(p.Simple.Button4.Bounds))
+                             p.Simple.Button3.PerformClick()
+                             Assert.True(p.Simple.ClientRectangle.Contains(p.Simple.Button4.Bounds) And p.Simple.ClientRectangle.Contains(p.Simple.GroupBox1.Bounds))
+                             Global.MedGui.My.MyProject.Forms.GuiOpt.DSS.Checked = True
+                             p.Simple.Button3.PerformClick()
+                             Assert.True(p.Simple.ClientRectangle.Contains(p.Simple.Button3.Bounds) And Not p.Simple.ClientRectangle.Contains(p.Simple.Button4.Bounds))
+                             Programma.Clicca(p.Simple, "OnDoubleClick")
+                             Assert.True(p.Simple.ClientRectangle.Contains(p.Simple.GroupBox1.Bounds))
                              p.Simple.Button4.PerformClick()
                              Assert.True(p.Adv.Visible And Not p.Simple.Visible)
                              Assert.Equal(7, p.Adv.TabControl1.TabCount)
@@ -32,21 +40,29 @@ Public Class LancioTests
     End Sub
 
     <Fact>
-    Public Sub A_dropped_7z_with_two_roms_opens_the_temp_list_and_the_chosen_one_loads()
+    Public Sub A_zip_of_one_rom_sets_its_system_and_a_dropped_zip_of_two_opens_the_temp_list_where_the_chosen_one_launches()
         Programma.Esegui(Sub(p)
                              p.Avvia()
                              Dim uno = p.ScriviRom("one.nes"), due = p.ScriviRom("two.nes")
-                             Dim archivio = IO.Path.Combine(IO.Path.GetDirectoryName(uno), "pair.7z")
-                             IO.File.Delete(archivio)
-                             Process.Start("7z", "a """ & archivio & """ """ & uno & """ """ & due & """").WaitForExit()
-                             p.Simple.Button1_DragDrop(p.Simple.Button1, New DragEventArgs(New DataObject(DataFormats.FileDrop, {archivio}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+                             Dim cartella = IO.Path.GetDirectoryName(uno)
+                             For Each archivio In {"pocket.zip", "pair.zip"}
+                                 IO.File.Delete(IO.Path.Combine(cartella, archivio))
+                             Next
+                             Process.Start("7z", "a """ & IO.Path.Combine(cartella, "pocket.zip") & """ """ & p.ScriviZeri("pocket.gb", 32768) & """").WaitForExit()
+                             Process.Start("7z", "a """ & IO.Path.Combine(cartella, "pair.zip") & """ """ & uno & """ """ & due & """").WaitForExit()
+                             p.Rispondi("Open", "Open", IO.Path.Combine(cartella, "pocket.zip"))
+                             p.Simple.Button1.PerformClick()
+                             Assert.Equal({"gb", "pocket"}, {p.Adv.SY.Text, p.Simple.TextBox1.Text})
+                             p.Simple.Button1_DragDrop(p.Simple.Button1, New DragEventArgs(New DataObject(DataFormats.FileDrop, {IO.Path.Combine(cartella, "pair.zip")}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
                              Dim lista = Global.MedGui.My.MyProject.Forms.RomSelector
                              Assert.True(lista.Visible)
                              Assert.Equal({"one.nes", "two.nes"}, lista.ListBox1.Items.Cast(Of String).OrderBy(Function(x) x))
                              lista.ListBox1.SelectedItem = "two.nes"
                              lista.GetType().GetMethod("ListBox1_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {lista.ListBox1, EventArgs.Empty})
-                             Assert.Equal(IO.Path.Combine(p.Cartella, "rom_temp", "two.nes"), p.Adv.TextBox1.Text)
-                             Assert.Equal({"two", "nes"}, {p.Simple.TextBox1.Text, p.Adv.SY.Text})
+                             Dim scelta = IO.Path.Combine(p.Cartella, "rom_temp", "two.nes")
+                             Assert.Equal({scelta, "two", "nes"}, {p.Adv.TextBox1.Text, p.Simple.TextBox1.Text, p.Adv.SY.Text})
+                             p.Simple.Button2.PerformClick()
+                             Assert.True(Programma.Attendi(Function() Programma.Mednafen().Any(Function(a) a.Last() = scelta), 10), "mednafen did not start")
                          End Sub)
     End Sub
 
@@ -86,8 +102,9 @@ Public Class LancioTests
     End Sub
 
     <Fact>
-    Public Sub A_refused_launch_shows_the_error_and_then_the_log()
+    Public Sub A_refused_launch_shows_the_error_and_then_the_log_in_its_window_or_the_text_editor()
         Programma.Esegui(Sub(p)
+                             Dim aperti = Programma.Browser()
                              p.Avvia()
                              p.Adv.TextBox1.Text = p.ScriviRom("refused.nes")
                              p.Adv.Custom.Text = "-no.such.setting 1"
@@ -97,6 +114,13 @@ Public Class LancioTests
                              Assert.True(Programma.Attendi(Function() p.Risposte.Count = 0, 10), String.Join("|", p.Visti))
                              Assert.Contains("Unrecognized argument: -no.such.setting", Global.MedGui.My.MyProject.Forms.ErLog.Log.Items.Cast(Of String).Last())
                              Assert.Equal("Select a rom or cue game", p.Simple.TextBox1.Text)
+                             Global.MedGui.My.MyProject.Forms.GuiOpt.STLog.Checked = True
+                             p.Adv.TextBox1.Text = p.ScriviRom("refused.nes")
+                             p.Rispondi("Generic Error", "Cancel")
+                             p.Adv.lancia_rom()
+                             Assert.True(Programma.Attendi(Function() p.Adv.TextBox1.Text = "", 10), String.Join("|", p.Visti))
+                             Assert.True(Programma.Attendi(Function() IO.File.ReadAllText(aperti) <> "", 5))
+                             Assert.Equal(IO.Path.Combine(p.Cartella, "stdout.txt"), IO.File.ReadAllText(aperti).Trim())
                          End Sub)
     End Sub
 
@@ -155,6 +179,12 @@ Public Class LancioTests
     <Fact>
     Public Sub Settings_are_kept_across_a_restart()
         Dim rom As String = Nothing
+        ' Each start reads the settings afresh from the saved file, and the first start finds none.
+        Dim avvio = Sub() GetType(Global.MedGui.My.MySettings).GetField("defaultInstance", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New Global.MedGui.My.MySettings())
+        For Each salvate In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            If IO.Path.GetFileName(IO.Path.GetDirectoryName(salvate)).StartsWith("MedGui") Then IO.File.Delete(salvate)
+        Next
+        avvio()
         Programma.Esegui(Sub(p)
                              p.Avvia()
                              rom = p.ScriviRom("kept.nes")
@@ -163,12 +193,11 @@ Public Class LancioTests
                              p.Simple.PSB.Checked = True
                              p.Adv.FUS.Checked = True
                              Global.MedGui.My.MySettings.Default.Save()
-                             Global.MedGui.My.MySettings.Default.Reload()
-                         End Sub)
+                         End Sub, azzera:=False)
+        avvio()
         Programma.Esegui(Sub(p)
-                             Global.MedGui.My.MySettings.Default.Reload()
                              p.Avvia()
-                             Assert.Equal({rom, "snes", "kept"}, {p.Adv.TextBox1.Text, p.Adv.SY.Text, p.Simple.TextBox1.Text})
+                             Assert.Equal({rom, "snes", "kept", "aspect", "2"}, {p.Adv.TextBox1.Text, p.Adv.SY.Text, p.Simple.TextBox1.Text, p.Adv.STR.Text, p.Adv.XA.Text})
                              Assert.True(p.Simple.PSB.Checked And p.Adv.FUS.Checked And p.Simple.FULS.Checked)
                          End Sub, azzera:=False)
     End Sub

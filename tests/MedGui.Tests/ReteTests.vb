@@ -7,11 +7,12 @@ Public Class ReteTests
                              rom = p.ScriviRom("recorded.nes")
                              IO.File.Delete(IO.Path.ChangeExtension(rom, ".wav"))
                              IO.File.Delete(IO.Path.ChangeExtension(rom, ".mov"))
+                             ' A first launch: mednafen keeps the settings of earlier launches in mednafen.cfg.
+                             IO.File.Delete(IO.Path.Combine(p.Cartella, "mednafen.cfg"))
                              p.Adv.TextBox1.Text = rom
                              p.Adv.SY.Text = "nes"
                              p.Adv.MOV.Checked = True
                              p.Adv.SND.Checked = True
-                             p.Adv.Custom.Text = "-sound.driver sdl" ' ALSA has no device here; SDL_AUDIODRIVER=dummy gives SDL one
                              Programma.Clicca(p.Adv.FNSAR)
                              p.Adv.Button17.PerformClick()
                              Assert.True(Programma.Attendi(Function() Programma.Mednafen().Count > 0, 10), "mednafen did not start")

@@ -58,7 +58,7 @@ Public Class ScaricaTests
     End Sub
 
     <Fact>
-    Public Sub Search_update_offers_a_newer_version_and_opens_it_in_the_browser()
+    Public Sub Search_update_offers_a_newer_version_and_the_rom_finder_a_search_each_opened_in_the_browser()
         Programma.Esegui(Sub(p)
                              Using s As New Sito(True)
                                  IO.File.WriteAllText(s.Cartella & "/version.txt", "v1.99997")
@@ -69,6 +69,12 @@ Public Class ScaricaTests
                                  p.Adv.Button33.PerformClick()
                                  Assert.True(Programma.Attendi(Function() IO.File.ReadAllText(aperti) <> "", 5), String.Join("|", p.Visti))
                                  Assert.Equal("http://downloads.example/MedGui/MedGui.zip", IO.File.ReadAllText(aperti).Trim())
+                                 p.Adv.TabControl1.SelectedTab = p.Adv.TabPage5
+                                 p.Adv.WS.Text = "Rom Find"
+                                 p.Adv.TextBox26.Text = "super mario"
+                                 p.Adv.Button29.PerformClick()
+                                 Assert.True(Programma.Attendi(Function() IO.File.ReadAllLines(aperti).Length = 2, 5))
+                                 Assert.Equal("http://www.romfind.com/search.php?q=super mario", IO.File.ReadAllLines(aperti)(1))
                              End Using
                          End Sub)
     End Sub

@@ -47,7 +47,17 @@ Public Class SchedeTests
                              Dim genie = p.ScriviZeri("gg.rom", 16)
                              p.Rispondi("Open", "Open", genie)
                              p.Adv.Button30.PerformClick()
-                             Assert.Contains("-nes.correct_aspect 1 -nes.gg 0 -nes.ggrom " & genie & " -nes.n106bs 1 -nes.no8lim 1 -nes.pal 1 -nes.input.port1 zapper -nes.input.port2 gamepad -nes.input.fcexp 4player", p.Lancia(p.ScriviRom("options.nes")))
+                             p.Adv.TabControl1.SelectedTab = p.Adv.TabPage4
+                             p.Adv.ComboBox2.Text = "hq2x"
+                             p.Adv.ComboBox1.Text = "sabr"
+                             p.Adv.ComboBox13.Text = "3"
+                             p.Adv.ComboBox12.Text = "4"
+                             p.Adv.ComboBox11.Text = "1"
+                             p.Adv.ComboBox10.Text = "3"
+                             p.Adv.TabControl1.SelectedTab = p.Adv.TabPage2
+                             Dim nes = p.Lancia(p.ScriviRom("options.nes"))
+                             Assert.Contains("-nes.special hq2x -nes.shader sabr -nes.scanlines 0 -nes.xscale 3 -nes.yscale 4 -nes.xscalefs 1 -nes.yscalefs 3", nes)
+                             Assert.Contains("-nes.correct_aspect 1 -nes.gg 0 -nes.ggrom " & genie & " -nes.n106bs 1 -nes.no8lim 1 -nes.pal 1 -nes.input.port1 zapper -nes.input.port2 gamepad -nes.input.fcexp 4player", nes)
 
                              p.Adv.SY.Text = "vb"
                              Programma.Clicca(p.Adv.V_PRES)
@@ -66,7 +76,11 @@ Public Class SchedeTests
                              p.Adv.TextBox8.Text = "Tester"
                              p.Adv.ComboBox21.Text = "ab"
                              Programma.Clicca(p.Adv.WSM)
-                             Assert.Contains("-wswan.name Tester -wswan.byear 1989 -wswan.bmonth 6 -wswan.bday 23 -wswan.blood ab -wswan.sex male", p.Lancia(p.ScriviZeri("swan.ws", 65536)))
+                             Programma.Clicca(p.Adv.REDw)
+                             Dim cigno = p.ScriviZeri("swan.ws", 65536)
+                             Assert.Contains("-wswan.name Tester -wswan.byear 1989 -wswan.bmonth 6 -wswan.bday 23 -wswan.blood ab -wswan.sex male -wswan.input.builtin gamepadraa", p.Lancia(cigno))
+                             Programma.Clicca(p.Adv.REDw)
+                             Assert.Contains("-wswan.input.builtin gamepad ", p.Lancia(cigno))
 
                              p.Adv.SY.Text = "ngp"
                              Programma.Clicca(p.Adv.NGJ)
