@@ -544,9 +544,11 @@ Namespace My
             End Set
         End Property
 
+        ' Saved as XML: under Mono a value saved as a string comes back without its leading and trailing spaces.
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute(" 800X600 ")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<string> 800X600 </string>"),  _
+         Global.System.Configuration.SettingsSerializeAsAttribute(Global.System.Configuration.SettingsSerializeAs.Xml)>  _
         Public Property RES_PRESETS() As String
             Get
                 Return CType(Me("RES_PRESETS"),String)

@@ -192,9 +192,11 @@ Public Class LancioTests
                              p.Adv.SY.Text = "snes"
                              p.Simple.PSB.Checked = True
                              p.Adv.FUS.Checked = True
+                             p.Adv.RES.Text = " 640X480 "
                              Global.MedGui.My.MySettings.Default.Save()
                          End Sub, azzera:=False)
         avvio()
+        Assert.Equal(" 640X480 ", Global.MedGui.My.MySettings.Default.RES_PRESETS)
         Programma.Esegui(Sub(p)
                              p.Avvia()
                              Assert.Equal({rom, "snes", "kept", "aspect", "2"}, {p.Adv.TextBox1.Text, p.Adv.SY.Text, p.Simple.TextBox1.Text, p.Adv.STR.Text, p.Adv.XA.Text})
