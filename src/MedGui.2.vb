@@ -155,6 +155,7 @@ Partial Public Class MedGui
                             ErLog.Log.Items.Add(line)
                             line = reader.ReadLine()
                         Loop
+                        reader.Close()
                         ErLog.ShowDialog()
                     Catch excpt As Exception
                         MessageBox.Show(excpt.Message)
@@ -171,7 +172,7 @@ Partial Public Class MedGui
             ElseIf mednew = MsgBoxResult.Ok Then
                 ver_internet()
                 If vint <> "OK" Then MsgBox("You must connect to the internet to download Mednafen.", MsgBoxStyle.Exclamation, "Online service missing") : Exit Sub
-                My.Computer.Network.DownloadFile("http://downloads.example/MedGui/mednafen.zip", cartella & "\temp\mednafen.zip", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
+                My.Computer.Network.DownloadFile("https://downloads.example/MedGui/mednafen.zip", cartella & "\temp\mednafen.zip", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                 ZipFilePath = cartella & "\temp\mednafen.zip"
                 PathZipEx = cartella
                 extract()
@@ -215,19 +216,19 @@ Partial Public Class MedGui
             If vint = "OK" Then
                 If mancante = "SevenZipSharp.dll" Or mancante = "7z" Then
 
-                    My.Computer.Network.DownloadFile("http://downloads.example/MedGui/SevenZipSharp.dll", cartella & "\SevenZipSharp.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
+                    My.Computer.Network.DownloadFile("https://downloads.example/MedGui/SevenZipSharp.dll", cartella & "\SevenZipSharp.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                     contr_os()
                     If c_OS = "32" Then
-                        My.Computer.Network.DownloadFile("http://downloads.example/MedGui/7z.dll", cartella & "\7z.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
+                        My.Computer.Network.DownloadFile("https://downloads.example/MedGui/7z.dll", cartella & "\7z.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                     ElseIf c_OS = "64" Then
-                        My.Computer.Network.DownloadFile("http://downloads.example/MedGui/7z64.dll", cartella & "\7z64.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
+                        My.Computer.Network.DownloadFile("https://downloads.example/MedGui/7z64.dll", cartella & "\7z64.dll", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                     End If
 
                     MsgBox("Necessary compressed library download successfull!" & vbNewLine & "Please reboot MedGui!!", vbInformation, "Generic message")
                     MedGuiSimple.Close()
                     Me.Close()
                 ElseIf mancante = "Mednafen.exe" Then
-                    My.Computer.Network.DownloadFile("http://downloads.example/MedGui/mednafen.zip", cartella & "\temp\mednafen.zip", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
+                    My.Computer.Network.DownloadFile("https://downloads.example/MedGui/mednafen.zip", cartella & "\temp\mednafen.zip", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER", True, 500, True)
                     ZipFilePath = cartella & "\temp\mednafen.zip"
                     PathZipEx = cartella
                     extract()
@@ -299,6 +300,7 @@ Partial Public Class MedGui
 
     Sub ver_internet()
 
+        vint = ""
         Try
             Dim vpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("http://www.google.it")
             Dim vwebResponse As System.Net.HttpWebResponse = vpageRequest.GetResponse()
@@ -318,21 +320,21 @@ Partial Public Class MedGui
 
     Sub siterom()
         If WS.Text = "DOPEROMS" Then
-            toolink = "http://www.doperoms.com/search.php?s=" & TextBox26.Text & "&method=ROM"
+            toolink = "http://www.doperoms.com/search.php?s=" & Uri.EscapeDataString(TextBox26.Text) & "&method=ROM"
         ElseIf WS.Text = "EMUPARADISE" Then
-            toolink = "http://www.emuparadise.org/roms/search.php?query=" & TextBox26.Text
+            toolink = "http://www.emuparadise.org/roms/search.php?query=" & Uri.EscapeDataString(TextBox26.Text)
         ElseIf WS.Text = "Frozen-Roms" Then
-            toolink = "http://frozen-roms.in/?q=" & TextBox26.Text & "&x=q&b=0"
+            toolink = "http://frozen-roms.in/?q=" & Uri.EscapeDataString(TextBox26.Text) & "&x=q&b=0"
         ElseIf WS.Text = "Planet Emu" Then
-            toolink = "http://www.planetemu.net/?section=recherche&recherche=" & TextBox26.Text & "&type=Tous%20les%20mots&rubrique=roms"
+            toolink = "http://www.planetemu.net/?section=recherche&recherche=" & Uri.EscapeDataString(TextBox26.Text) & "&type=Tous%20les%20mots&rubrique=roms"
         ElseIf WS.Text = "Rom Find" Then
-            toolink = "http://www.romfind.com/search.php?q=" & TextBox26.Text
+            toolink = "http://www.romfind.com/search.php?q=" & Uri.EscapeDataString(TextBox26.Text)
         ElseIf WS.Text = "ROM World" Then
-            toolink = "http://www.rom-world.com/search/?q=" & TextBox26.Text & "&submit"
+            toolink = "http://www.rom-world.com/search/?q=" & Uri.EscapeDataString(TextBox26.Text) & "&submit"
         ElseIf WS.Text = "ROMULATION" Then
-            toolink = "http://www.romulation.net/downloads/search/" & TextBox26.Text
+            toolink = "http://www.romulation.net/downloads/search/" & Uri.EscapeDataString(TextBox26.Text)
         ElseIf WS.Text = "SnesOrama" Then
-            toolink = "http://snesorama.us/ROMS/?s=%2A&q=" & TextBox26.Text
+            toolink = "http://snesorama.us/ROMS/?s=%2A&q=" & Uri.EscapeDataString(TextBox26.Text)
         ElseIf WS.Text = "Mednafen Bios" Then
             toolink = "http://downloads.example/MedGui/firmware.zip"
         End If

@@ -230,6 +230,7 @@ Public Class MedGuiSimple
         g = Me.CreateGraphics()
         ppix = g.DpiX
         ppiy = g.DpiY
+        g.Dispose()
     End Sub
 
     Private Sub FULS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FULS.Click
@@ -279,10 +280,10 @@ Public Class MedGuiSimple
         dand = True
 
         Dim e_acca As Integer = 1
-        ' Only the last eight characters of the path are kept, split on dots, and the last piece
+        ' Only the last eight characters of the path (all of a shorter one) are kept, split on dots, and the last piece
         ' becomes the extension. Example: "C:\roms\mario.nes" gives "ario.nes", then ".nes". With
         ' no dot, the lowercase eight-character tail is kept as it is.
-        est_rom = LCase(MedGui.TextBox1.Text.Substring((MedGui.TextBox1.Text.Length - 8)))
+        est_rom = LCase(Strings.Right(MedGui.TextBox1.Text, 8))
 
         Dim arr As String() = Split(est_rom, ".")
         For e_acca = 1 To UBound(arr)

@@ -11,6 +11,7 @@ Public Class ScaricaTests
                                      p.Rispondi("Generic message", "OK")
                                      p.Avvia()
                                      Assert.True(IO.File.Exists(exe), String.Join("|", p.Visti))
+                                     Assert.Contains("200 OK https://downloads.example/MedGui/mednafen.zip", s.Richieste)
                                      p.Adv.TextBox1.Text = p.ScriviRom("downloaded.nes")
                                      p.Adv.lancia_rom()
                                      Assert.True(Programma.Attendi(Function() Programma.Mednafen().Count > 0, 10), "mednafen did not start")
@@ -36,8 +37,33 @@ Public Class ScaricaTests
                                      p.Adv.lancia_rom()
                                      Assert.True(Programma.Attendi(Function() p.Risposte.Count = 0, 15), String.Join("|", p.Visti))
                                      Assert.True(IO.File.Exists(p.Cartella & "/scaricato.txt"))
+                                     Assert.Contains("200 OK https://downloads.example/MedGui/mednafen.zip", s.Richieste)
                                  Finally
                                      IO.File.Delete(p.Cartella & "/scaricato.txt")
+                                 End Try
+                             End Using
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_missing_SevenZipSharp_is_downloaded_at_start_with_the_7_Zip_library()
+        Programma.Esegui(Sub(p)
+                             Using s As New Sito(True)
+                                 Dim dll = p.Cartella & "/SevenZipSharp.dll", libreria = p.Cartella & "/7z64.dll"
+                                 IO.File.Copy(dll, s.Cartella & "/SevenZipSharp.dll")
+                                 IO.File.Copy(p.Cartella & "/7z.dll", s.Cartella & "/7z64.dll")
+                                 IO.File.Move(dll, dll & ".orig")
+                                 Try
+                                     p.Rispondi("Error Load message", "Yes")
+                                     p.Rispondi("Generic message", "OK")
+                                     p.Simple.Show()
+                                     Assert.True(Programma.Attendi(Function() p.Risposte.Count = 0, 10), String.Join("|", p.Visti))
+                                     Assert.True(IO.File.Exists(dll) And IO.File.Exists(libreria))
+                                     Assert.Contains("200 OK https://downloads.example/MedGui/SevenZipSharp.dll", s.Richieste)
+                                 Finally
+                                     IO.File.Delete(dll)
+                                     IO.File.Move(dll & ".orig", dll)
+                                     IO.File.Delete(libreria)
                                  End Try
                              End Using
                          End Sub)
@@ -74,7 +100,7 @@ Public Class ScaricaTests
                                  p.Adv.TextBox26.Text = "super mario"
                                  p.Adv.Button29.PerformClick()
                                  Assert.True(Programma.Attendi(Function() IO.File.ReadAllLines(aperti).Length = 2, 5))
-                                 Assert.Equal("http://www.romfind.com/search.php?q=super mario", IO.File.ReadAllLines(aperti)(1))
+                                 Assert.Equal("http://www.romfind.com/search.php?q=super%20mario", IO.File.ReadAllLines(aperti)(1))
                              End Using
                          End Sub)
     End Sub
@@ -94,18 +120,19 @@ Public Class ScaricaTests
 End Class
 
 ' The site as a fresh program finds it: its requests go to a free local port, where the stand-in server
-' serves a folder holding mednafen.zip (the launcher, with its mode, and scaricato.txt) if avvia.
+' serves a folder holding mednafen.zip (the launcher, with its mode, and scaricato.txt) if avvia, and
+' records the requests that it answered.
 Public Class Sito
     Implements IDisposable
 
     Public ReadOnly Cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "medgui-site")
     Private ReadOnly Proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
     Private ReadOnly Server As Process
+    Public ReadOnly Richieste As New Concurrent.ConcurrentQueue(Of String)
 
     Public Sub New(ByVal avvia As Boolean)
         Dim porta = Programma.PortaLibera()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", porta)
-        Global.MedGui.Module1.vint = Nothing
         If Not avvia Then Return
         Dim bin = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
         IO.Directory.CreateDirectory(Cartella)
@@ -119,11 +146,17 @@ Public Class Sito
             zip.CreateEntry("scaricato.txt")
         End Using
         Server = Process.Start(New ProcessStartInfo("mono", """" & bin & "downloads-server.exe"" " & porta & " """ & Cartella & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Server.StandardOutput.ReadLine()
+        AddHandler Server.OutputDataReceived, Sub(o, riga) Richieste.Enqueue(riga.Data)
+        Server.BeginOutputReadLine()
+        Threading.SpinWait.SpinUntil(Function() Richieste.Count > 0, 30000)
+        ' The program trusts the stand-in's own certificate, as a run by hand does with cert-sync (README).
+        Dim certificato As New Security.Cryptography.X509Certificates.X509Certificate2(IO.Path.Combine(IO.Path.GetTempPath(), "downloads-server", "downloads.example.pfx"), "")
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function(o, c, catena, errori) c.GetCertHashString() = certificato.GetCertHashString()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Net.WebRequest.DefaultWebProxy = Proxy
+        Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
         If Server IsNot Nothing Then Server.Kill()
         If IO.Directory.Exists(Cartella) Then IO.Directory.Delete(Cartella, True)
     End Sub
