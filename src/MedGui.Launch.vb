@@ -213,7 +213,7 @@ Partial Public Class MedGui
         End If
     End Sub
 
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         CUE.ShowDialog()
     End Sub
 

@@ -45,7 +45,7 @@ Partial Public Class MedGui
         End If
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TextBox12.Text = FolderBrowserDialog1.SelectedPath
         End If
@@ -293,7 +293,7 @@ Partial Public Class MedGui
         End If
     End Sub
 
-    Private Sub Button29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         siterom()
         richiamolink()
     End Sub
@@ -406,7 +406,7 @@ Partial Public Class MedGui
         richiamolink()
     End Sub
 
-    Private Sub TextBox26_KeyUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox26.KeyUp
+    Private Sub TextBox26_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox26.KeyUp
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             siterom()

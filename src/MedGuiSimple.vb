@@ -185,7 +185,7 @@ Public Class MedGuiSimple
         MedGui.richiamolink()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lock.Click
+    Private Sub lock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lock.Click
         ' Only Lime and Red are toggled; any other colour is left unchanged. The colour is bound
         ' to EMU_LOCK, so the choice is saved.
         If lock.BackColor = Color.Lime Then
@@ -212,11 +212,11 @@ Public Class MedGuiSimple
         conemu()
         ToolTip1.SetToolTip(PictureBox1, "Emulate " + c_emulate + " system")
     End Sub
-    Private Sub RadioButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSL.Click
+    Private Sub PSL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSL.Click
         PSL.Checked = True
     End Sub
 
-    Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSC.Click
+    Private Sub PSC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSC.Click
         PSC.Checked = True
     End Sub
     ' Under Mono the form scales its controls for its font (designed at 6x13, AutoScaleDimensions), so
@@ -245,7 +245,7 @@ Public Class MedGuiSimple
         stato_ceck_simple()
     End Sub
 
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Stops at index 0, so the first console never wraps round to the last.
         If MedGui.SY.SelectedIndex > 0 Then
             MedGui.SY.SelectedIndex -= 1
