@@ -72,7 +72,7 @@ Partial Public Class MedGui
         Dim opzioni As String = " -force_module " & s & " -video.fs " & attivo(FUS) & " -video.glvsync " & attivo(VS) &
             " -video.frameskip " & attivo(FRS) & " -autosave " & attivo(EAS) & " -video.driver " & LCase(V_DR.Text) &
             " -sound " & attivo(ES) & " -sound.rate " & SR.Text & " -sound.volume " & TrackBar5.Value &
-            " -sound.buffer_time " & TrackBar6.Value & " -input.autofirefreq " & TrackBar7.Value & p1 & p2 & p3 & p4 & p5 & p6
+            " -sound.buffer_time " & TrackBar6.Value & " -input.autofirefreq " & TrackBar7.Value & path_snap & path_sav & path_state & path_movie & path_cheat & path_palette
 
         Dim xres As String = RX.Text, yres As String = RY.Text
         If c_set.Checked = False Then

@@ -54,12 +54,12 @@ Partial Public Class MedGui
     End Sub
 
     Sub path()
-        p1 = " -path_snap " & Chr(34) & TextBox12.Text & Chr(34)
-        p2 = " -path_sav " & Chr(34) & TextBox13.Text & Chr(34)
-        p3 = " -path_state " & Chr(34) & TextBox11.Text & Chr(34)
-        p4 = " -path_movie " & Chr(34) & TextBox14.Text & Chr(34)
-        p5 = " -path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
-        p6 = " -path_palette " & Chr(34) & TextBox16.Text & Chr(34)
+        path_snap = " -path_snap " & Chr(34) & TextBox12.Text & Chr(34)
+        path_sav = " -path_sav " & Chr(34) & TextBox13.Text & Chr(34)
+        path_state = " -path_state " & Chr(34) & TextBox11.Text & Chr(34)
+        path_movie = " -path_movie " & Chr(34) & TextBox14.Text & Chr(34)
+        path_cheat = " -path_cheat " & Chr(34) & TextBox15.Text & Chr(34)
+        path_palette = " -path_palette " & Chr(34) & TextBox16.Text & Chr(34)
     End Sub
 
     Sub chiudi_intro()
@@ -483,7 +483,7 @@ Partial Public Class MedGui
             End If
             bios()
             path()
-            Shell(Chr(34) & cartella & eseguibile & Chr(34) & gba_bios & md_bios & psx_bios & rom_bios & cd_bios & p1 & p2 & p3 & p4 & p5 & p6, vbMinimizedFocus)
+            Shell(Chr(34) & cartella & eseguibile & Chr(34) & gba_bios & md_bios & psx_bios & rom_bios & cd_bios & path_snap & path_sav & path_state & path_movie & path_cheat & path_palette, vbMinimizedFocus)
             Load_CD()
             barre()
             resolution()

@@ -41,7 +41,7 @@ Public Class MedGuiSimple
     Private Sub MedGuiSimple_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
         ppix = 120
         ppiy = 120
-        set_dip()
+        set_dpi()
     End Sub
     Private Sub MedGuiSimple_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
@@ -54,7 +54,7 @@ Public Class MedGuiSimple
         sw = False
         dpi_corr()
         Me.Width = scala(317)
-        set_dip()
+        set_dpi()
         Me.Text = ("MedGui Simple " + MedGui.Versione.Text)
         ' opzioni runs after avvio, so the chosen preset's values are written last.
         MedGui.avvio()
@@ -113,7 +113,7 @@ Public Class MedGuiSimple
         Me.Hide()
         c_a = True
         MedGui.Visible = True
-        set_dip()
+        set_dpi()
         ' Me was hidden just above, so this always takes the Snaps_pos1 branch.
         If Me.Visible = True Then
             Snaps_pos()

@@ -1,6 +1,6 @@
 Module Module1
     Public cartella, eseguibile, intro, personale, toolink, vint, mancante, pce_f_n, tpce As String
-    Public cd_bios, rom_bios, md_bios, psx_bios, gba_bios, p1, p2, p3, p4, p5, p6, stdout As String
+    Public cd_bios, rom_bios, md_bios, psx_bios, gba_bios, path_snap, path_sav, path_state, path_movie, path_cheat, path_palette, stdout As String
     Public ZipFilePath, PathZipEx, cartemp, c_OS, est_rom, c_emulate As String
     Public sw, c_a, dand, test As Boolean
     Public ppix, ppiy As Single
@@ -90,7 +90,7 @@ Module Module1
         End Select
     End Sub
 
-    Sub set_dip()
+    Sub set_dpi()
         If ppix = 120 Then MedGuiSimple.Width = MedGuiSimple.scala(469)
     End Sub
 

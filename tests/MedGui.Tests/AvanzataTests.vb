@@ -50,7 +50,7 @@ Public Class AvanzataTests
                              Assert.Contains("filesys.path_state " & cartella, IO.File.ReadAllLines(IO.Path.Combine(p.Cartella, "mednafen.cfg")))
                              p.Adv.Button19.PerformClick()
                              Assert.Equal("", p.Adv.TextBox11.Text)
-                             Assert.Equal(" -path_state """"", Global.MedGui.Module1.p3)
+                             Assert.Equal(" -path_state """"", Global.MedGui.Module1.path_state)
                          End Sub)
     End Sub
 
