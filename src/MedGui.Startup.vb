@@ -63,27 +63,21 @@ Partial Public Class MedGui
     End Sub
 
     Sub chiudi_intro()
-        Dim pp3 As Process
-        Dim arrayProcessipp3() As Process = Process.GetProcessesByName("MedGui_intro")
-        For Each pp3 In arrayProcessipp3
-            pp3.Kill()
-        Next pp3
+        For Each processo As Process In Process.GetProcessesByName("MedGui_intro")
+            processo.Kill()
+        Next processo
     End Sub
 
     Sub chiudi_mednafen()
-        Dim pp As Process
-        Dim arrayProcessipp() As Process = Process.GetProcessesByName("mednafen")
-        For Each pp In arrayProcessipp
-            pp.Kill()
-        Next pp
+        For Each processo As Process In Process.GetProcessesByName("mednafen")
+            processo.Kill()
+        Next processo
     End Sub
 
     Sub chiudi_medgui()
-        Dim pp1 As Process
-        Dim arrayProcessipp1() As Process = Process.GetProcessesByName("MedGui")
-        For Each pp1 In arrayProcessipp1
-            pp1.Kill()
-        Next pp1
+        For Each processo As Process In Process.GetProcessesByName("MedGui")
+            processo.Kill()
+        Next processo
     End Sub
 
     Sub percorso()
@@ -145,11 +139,9 @@ Partial Public Class MedGui
                     Process.Start("xdg-open", stdout.Trim)
                 ElseIf GuiOpt.STLog.Checked = False Then
                     Try
-                        Dim reader As System.IO.StreamReader = Nothing
-                        Dim line As String = Nothing
                         ErLog.Log.Items.Clear()
-                        reader = New StreamReader(cartella & "\stdout.txt")
-                        line = reader.ReadLine()
+                        Dim reader As New StreamReader(cartella & "\stdout.txt")
+                        Dim line As String = reader.ReadLine()
 
                         Do While Not line Is Nothing
                             ErLog.Log.Items.Add(line)
@@ -437,9 +429,9 @@ Partial Public Class MedGui
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
 
         SR.Text = "22050"
-        TrackBar5.Value = "75"
+        TrackBar5.Value = 75
         VOL.Text = "75"
-        TrackBar6.Value = "52"
+        TrackBar6.Value = 52
         BUF.Text = "52"
         ES.Checked = True
         FM.Checked = False

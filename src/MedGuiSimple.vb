@@ -55,7 +55,7 @@ Public Class MedGuiSimple
         dpi_corr()
         Me.Width = scala(317)
         set_dpi()
-        Me.Text = ("MedGui Simple " + MedGui.Versione.Text)
+        Me.Text = "MedGui Simple " + MedGui.Versione.Text
         ' opzioni runs after avvio, so the chosen preset's values are written last.
         MedGui.avvio()
         opzioni()
@@ -75,25 +75,25 @@ Public Class MedGuiSimple
         ' MedGui value as it is.
         If PSB.Checked = True Then
             resetta()
-            MedGui.SR.Text = ("48000")
-            MedGui.RES.Text = ("Desktop")
+            MedGui.SR.Text = "48000"
+            MedGui.RES.Text = "Desktop"
             MedGui.VS.Checked = True
-            MedGui.V_DR.Text = ("Opengl")
+            MedGui.V_DR.Text = "Opengl"
             MedGui.FRS.Checked = False
         ElseIf PSM.Checked = True Then
             resetta()
-            MedGui.SR.Text = ("44100")
-            MedGui.RES.Text = (" 800X600 ")
+            MedGui.SR.Text = "44100"
+            MedGui.RES.Text = " 800X600 "
             MedGui.VS.Checked = False
-            MedGui.V_DR.Text = ("Opengl")
+            MedGui.V_DR.Text = "Opengl"
             MedGui.FRS.Checked = False
         ElseIf PSL.Checked = True Then
             resetta()
-            MedGui.SR.Text = ("22050")
-            MedGui.RES.Text = (" 640X480 ")
+            MedGui.SR.Text = "22050"
+            MedGui.RES.Text = " 640X480 "
             MedGui.VS.Checked = False
             GuiOpt.DSS.Checked = True
-            MedGui.V_DR.Text = ("Sdl")
+            MedGui.V_DR.Text = "Sdl"
             MedGui.FRS.Checked = True
 
         ElseIf PSC.Checked = True Then
@@ -160,10 +160,10 @@ Public Class MedGuiSimple
         MedGui.c_set.Checked = False
         MedGui.resolution()
 
-        MedGui.TrackBar5.Value = ("75")
-        MedGui.VOL.Text = ("75")
-        MedGui.TrackBar6.Value = ("52")
-        MedGui.BUF.Text = ("52")
+        MedGui.TrackBar5.Value = 75
+        MedGui.VOL.Text = "75"
+        MedGui.TrackBar6.Value = 52
+        MedGui.BUF.Text = "52"
         MedGui.ES.Checked = True
         MedGui.FM.Checked = False
         MedGui.SCA.Text = "0"
@@ -176,12 +176,12 @@ Public Class MedGuiSimple
     End Sub
 
     Private Sub Forum_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Forum.LinkClicked
-        toolink = ("http://forum.fobby.net/index.php?t=msg&goto=1501&")
+        toolink = "http://forum.fobby.net/index.php?t=msg&goto=1501&"
         MedGui.richiamolink()
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        toolink = ("http://mednafen.sourceforge.net/")
+        toolink = "http://mednafen.sourceforge.net/"
         MedGui.richiamolink()
     End Sub
 
@@ -226,8 +226,7 @@ Public Class MedGuiSimple
     End Function
 
     Sub dpi_corr()
-        Dim g As System.Drawing.Graphics
-        g = Me.CreateGraphics()
+        Dim g As System.Drawing.Graphics = Me.CreateGraphics()
         ppix = g.DpiX
         ppiy = g.DpiY
         g.Dispose()
