@@ -1,4 +1,4 @@
-' Issue 3: the buttons and option controls of the advanced window.
+' The buttons and option controls of the advanced window.
 Public Class AvanzataTests
     <Fact>
     Public Sub Rom_launch_and_the_window_buttons_do_their_jobs()

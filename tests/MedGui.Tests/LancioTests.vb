@@ -1,4 +1,4 @@
-' Issue 2: start, choosing a rom, launching mednafen, and the windows around the launch.
+' Start, choosing a rom, launching mednafen, and the windows around the launch.
 Public Class LancioTests
     <Fact>
     Public Sub Start_shows_the_simple_window_and_switches_to_the_advanced_one_and_back()

@@ -1,4 +1,4 @@
-' Issue 4: the per-system tabs pass their options to the real mednafen.
+' The per-system tabs pass their options to the real mednafen.
 Public Class SchedeTests
     <Fact>
     Public Sub The_pc_engine_tab_options_reach_pce_and_pce_fast()
